@@ -48,7 +48,7 @@ Partial Public Class frmSettings
                 cmbServerCommunity.SelectedIndex = GetINIValue(SettingsINI(FullPath), "ServerCommunity", 2)
                 txtConfigVersion.Text = GetINIValue(SettingsINI(FullPath), "ConfigVersion", "")
                 txtBlueprintConfigVersion.Text = GetINIValue(SettingsINI(FullPath), "BlueprintConfigVersion", "")
-                nudPlayerKnockback.Value = GetINIValue(SettingsINI(FullPath), "PlayerKnockbackMultiplier", True)
+                nudPlayerKnockback.Value = GetINIValue(SettingsINI(FullPath), "PlayerKnockbackMultiplier", "1.000000")
                 ' The defaults are strings that are implicitly converted to Decimal. A stored
                 ' value outside a control's Minimum/Maximum throws in the same way as a bad index.
                 nudNPCKnockback.Value = GetINIValue(SettingsINI(FullPath), "NPCKnockbackMultiplier", "1.000000")
@@ -120,6 +120,7 @@ Partial Public Class frmSettings
                 chkRBNorthAmerica.Checked = GetINIValue(SettingsINI(FullPath), "RegionAllowNorthAmerica", True)
                 chkRBOceania.Checked = GetINIValue(SettingsINI(FullPath), "RegionAllowOceania", True)
                 chkRBSouthAmerica.Checked = GetINIValue(SettingsINI(FullPath), "RegionAllowSouthAmerica", True)
+                txtRBList.Text = GetINIValue(SettingsINI(FullPath), "RegionBlockList", "")
 
                 chkCanBeDamaged.Checked = GetINIValue(SettingsINI(FullPath), "bCanBeDamaged", True)
                 ' An empty MultiHome value leaves the box blank.
@@ -160,7 +161,7 @@ Partial Public Class frmSettings
                 ' Misc settings with no tab
                 chkShutdownOnLoadError.Checked = GetINIValue(SettingsINI(FullPath), "IsLoadErrorsFatal", False)
                 ' Unlike the multiplier defaults above, these defaults are integers.
-                nudMaxClanSize.Value = GetINIValue(SettingsINI(FullPath), "clanMaxSize", 30)
+                nudMaxClanSize.Value = GetINIValue(SettingsINI(FullPath), "ClanMaxSize", 30)
                 nudItemSpoilRate.Value = GetINIValue(SettingsINI(FullPath), "ItemSpoilRateScale", 1)
                 nudHarvestAmountMultiplier.Value = GetINIValue(SettingsINI(FullPath), "HarvestAmountMultiplier", 1)
                 nudResourceRespawnMultiplier.Value = GetINIValue(SettingsINI(FullPath), "ResourceRespawnSpeedMultiplier", 1)

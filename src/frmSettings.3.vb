@@ -148,6 +148,7 @@ Partial Public Class frmSettings
                 iniParsed(sectionHeader)("AvatarSummoningTimeWeekdayEnd") = SetValidTimeSetting(dtpAvatarWeekdayEnd.Text)
                 iniParsed(sectionHeader)("AvatarSummoningTimeWeekendStart") = SetValidTimeSetting(dtpAvatarWeekendStart.Text)
                 iniParsed(sectionHeader)("AvatarSummoningTimeWeekendEnd") = SetValidTimeSetting(dtpAvatarWeekendEnd.Text)
+                iniParsed(sectionHeader)("ServerMessageOfTheDay") = txtMOTD.Text.Replace(vbCrLf, "<br>")
                 iniParsed(sectionHeader)("PVPEnabled") = chkPVPEnabled.Checked
                 iniParsed(sectionHeader)("IsLoadErrorsFatal") = chkShutdownOnLoadError.Checked
                 iniParsed(sectionHeader)("ClanMaxSize") = nudMaxClanSize.Text

@@ -21,7 +21,7 @@ Partial Public Class frmSettings
         settings.ReloadValues
     End Sub
 
-    Private Sub frmSettings_Load(sender As Object, e As EventArgs)
+    Private Sub frmSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' These combo defaults are set before the merge and display, which may overwrite them.
         ' Each index must exist in its list, or the assignment throws.
         cmbNPCMindReading.SelectedIndex = 0
@@ -31,9 +31,9 @@ Partial Public Class frmSettings
         cmbServerRegion.SelectedIndex = 1
         cmbLQAVPMethod.SelectedIndex = 2
         cmbServerVoiceChat.SelectedIndex = 1
-        ' Both paths are built from the install folder text as it stands at this point.
-        settings.MergeINIFiles(txtServerInstallFolder.Text & "\ConanSandbox\Config\DefaultServerSettings.ini", txtServerInstallFolder.Text & "\ConanSandbox\Saved\Config\WindowsServer\ServerSettings.ini")
         Me.DisplaySettings()
+        ' Both paths are built from the install folder that DisplaySettings has just filled in.
+        settings.MergeINIFiles(txtServerInstallFolder.Text & "\ConanSandbox\Config\DefaultServerSettings.ini", txtServerInstallFolder.Text & "\ConanSandbox\Saved\Config\WindowsServer\ServerSettings.ini")
         Me.DisplayINISettings()
     End Sub
 
