@@ -134,20 +134,20 @@ Partial Public Class frmSettings
                 iniParsed(sectionHeader)("RestrictPVPTime") = chkRestrictPVPEnabled.Checked
                 ' Each start and end time is written even when its restriction box is unchecked,
                 ' so the times are kept for later use.
-                iniParsed(sectionHeader)("PVPTimeWeekdayStart") = SetValidTimeSetting(dtpPVPWeekdayStart.Text)
-                iniParsed(sectionHeader)("PVPTimeWeekdayEnd") = SetValidTimeSetting(dtpPVPWeekdayEnd.Text)
-                iniParsed(sectionHeader)("PVPTimeWeekendStart") = SetValidTimeSetting(dtpPVPWeekendStart.Text)
-                iniParsed(sectionHeader)("PVPTimeWeekendEnd") = SetValidTimeSetting(dtpPVPWeekendEnd.Text)
+                iniParsed(sectionHeader)("PVPTimeWeekdayStart") = SetValidTimeSetting(dtpPVPWeekdayStart.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("PVPTimeWeekdayEnd") = SetValidTimeSetting(dtpPVPWeekdayEnd.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("PVPTimeWeekendStart") = SetValidTimeSetting(dtpPVPWeekendStart.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("PVPTimeWeekendEnd") = SetValidTimeSetting(dtpPVPWeekendEnd.Value.ToString("HH:mm"))
                 iniParsed(sectionHeader)("RestrictPVPBuildingDamageTime") = chkRestrictPVPBuildingEnabled.Checked
-                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekdayStart") = SetValidTimeSetting(dtpBuildingWeekdayStart.Text)
-                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekdayEnd") = SetValidTimeSetting(dtpBuildingWeekdayEnd.Text)
-                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekendStart") = SetValidTimeSetting(dtpBuildingWeekendStart.Text)
-                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekendEnd") = SetValidTimeSetting(dtpBuildingWeekendEnd.Text)
+                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekdayStart") = SetValidTimeSetting(dtpBuildingWeekdayStart.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekdayEnd") = SetValidTimeSetting(dtpBuildingWeekdayEnd.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekendStart") = SetValidTimeSetting(dtpBuildingWeekendStart.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("PVPBuildingDamageTimeWeekendEnd") = SetValidTimeSetting(dtpBuildingWeekendEnd.Value.ToString("HH:mm"))
                 iniParsed(sectionHeader)("RestrictAvatarSummoningTime") = chkRestrictAvatarSummoningEnabled.Checked
-                iniParsed(sectionHeader)("AvatarSummoningTimeWeekdayStart") = SetValidTimeSetting(dtpAvatarWeekdayStart.Text)
-                iniParsed(sectionHeader)("AvatarSummoningTimeWeekdayEnd") = SetValidTimeSetting(dtpAvatarWeekdayEnd.Text)
-                iniParsed(sectionHeader)("AvatarSummoningTimeWeekendStart") = SetValidTimeSetting(dtpAvatarWeekendStart.Text)
-                iniParsed(sectionHeader)("AvatarSummoningTimeWeekendEnd") = SetValidTimeSetting(dtpAvatarWeekendEnd.Text)
+                iniParsed(sectionHeader)("AvatarSummoningTimeWeekdayStart") = SetValidTimeSetting(dtpAvatarWeekdayStart.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("AvatarSummoningTimeWeekdayEnd") = SetValidTimeSetting(dtpAvatarWeekdayEnd.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("AvatarSummoningTimeWeekendStart") = SetValidTimeSetting(dtpAvatarWeekendStart.Value.ToString("HH:mm"))
+                iniParsed(sectionHeader)("AvatarSummoningTimeWeekendEnd") = SetValidTimeSetting(dtpAvatarWeekendEnd.Value.ToString("HH:mm"))
                 iniParsed(sectionHeader)("ServerMessageOfTheDay") = txtMOTD.Text.Replace(vbCrLf, "<br>")
                 iniParsed(sectionHeader)("PVPEnabled") = chkPVPEnabled.Checked
                 iniParsed(sectionHeader)("IsLoadErrorsFatal") = chkShutdownOnLoadError.Checked
