@@ -18,4 +18,8 @@ Public Class frmMain
     Private Sub tsbAbout_Click(sender As Object, e As EventArgs) Handles tsbAbout.Click
         frmAbout.ShowDialog()
     End Sub
+
+    Private Sub tmrHealthCheck_Tick(sender As Object, e As EventArgs) Handles tmrHealthCheck.Tick
+        server.IsRunning("", "")
+    End Sub
 End Class
