@@ -148,7 +148,7 @@ Partial Public Class frmSettings
                 iniParsed(sectionHeader)("AvatarSummoningTimeWeekdayEnd") = SetValidTimeSetting(dtpAvatarWeekdayEnd.Value.ToString("HH:mm"))
                 iniParsed(sectionHeader)("AvatarSummoningTimeWeekendStart") = SetValidTimeSetting(dtpAvatarWeekendStart.Value.ToString("HH:mm"))
                 iniParsed(sectionHeader)("AvatarSummoningTimeWeekendEnd") = SetValidTimeSetting(dtpAvatarWeekendEnd.Value.ToString("HH:mm"))
-                iniParsed(sectionHeader)("ServerMessageOfTheDay") = txtMOTD.Text.Replace(vbCrLf, "<br>")
+                iniParsed(sectionHeader)("ServerMessageOfTheDay") = String.Join("<br>", txtMOTD.Lines)
                 iniParsed(sectionHeader)("PVPEnabled") = chkPVPEnabled.Checked
                 iniParsed(sectionHeader)("IsLoadErrorsFatal") = chkShutdownOnLoadError.Checked
                 iniParsed(sectionHeader)("ClanMaxSize") = nudMaxClanSize.Text

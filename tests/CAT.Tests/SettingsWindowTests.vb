@@ -58,7 +58,7 @@ Public Class SettingsWindowTests
     Public Sub SaveWritesTheChangedFieldsToTheFilesAndMySettings()
         Dim form = OpenSettings()
         form.nudMaxClanSize.Value = 20
-        form.txtMOTD.Text = "Line one" & vbCrLf & "Line two"
+        form.txtMOTD.Text = "Line one" & vbLf & "Line two"
         form.txtRBList.Text = "DE"
         form.nudMaxPlayers.Value = 10
         form.txtServerName.Text = "Renamed"
