@@ -27,8 +27,9 @@ Module settings
             Else
                 'both files exist, do the merging here
                 dstDict = ReadINI(DestINIFile)
+                'a file that could not be read whole is not merged, so neither file is rewritten from part of it
+                If srcDict Is Nothing Or dstDict Is Nothing Then Return Nothing
 
-                'we're going to go ahead and guess that both files are the same sections.. possibly different values, but same sections
                 RevisedDest = New Dictionary(Of String, Collections.Specialized.NameValueCollection)
 
                 For Each Pair In srcDict
@@ -36,6 +37,8 @@ Module settings
                         'both of these should exist, according to a parallel logic statement in ReadINI... but..
                         Dim tempStoreSrc As New Collections.Specialized.NameValueCollection
                         Dim tempStoreDst As New Collections.Specialized.NameValueCollection
+                        'a section missing from the destination file counts as an empty one, so all its defaults are added
+                        Dim dstSection = If(dstDict.ContainsKey(Pair.Key), dstDict(Pair.Key), New Collections.Specialized.NameValueCollection)
 
                         'For Each item in our source INI master file
                         For Each srcItem In Pair.Value
@@ -44,17 +47,18 @@ Module settings
                             For Each srcValue In ItemListing
                                 'we're going to write this line to our destination dictionary file as commented out
                                 Dim IsComment As String = ""
-                                ' Lines that are already comments keep their key. Settings get a
+                                ' Lines that are already comments ("#" or ";") keep their key. Settings get a
                                 ' "#" prefix, so "Name=value" is written back to the default file
                                 ' as "#Name=value".
-                                If Not srcItem.StartsWith("#") Then
+                                If Not srcItem.StartsWith("#") And Not srcItem.StartsWith(";") Then
                                     IsComment = "#"
                                 End If
 
                                 tempStoreSrc.Add(IsComment & srcItem, srcValue)
 
                                 'next, if the destination dictionary item doesnt exist in the source dictionary, add it to the final dictionary
-                                If dstDict(Pair.Key)(srcItem) = Nothing And Not srcItem.StartsWith("#") Then
+                                ' A setting present with an empty value is not Nothing, so its default is not added.
+                                If dstSection(srcItem) Is Nothing And Not srcItem.StartsWith("#") And Not srcItem.StartsWith(";") Then
                                     tempStoreDst.Add(srcItem, srcValue)
                                 End If
                             Next
@@ -63,15 +67,13 @@ Module settings
                         'now, assign our small temp dictionary to the larger dictionary
                         RevisedSource.Add(Pair.Key, tempStoreSrc)
 
-                        'this is tricky. For the destination dictionary, we just want to copy everything but the comments
-                        For Each dstItem In dstDict
-                            For Each secondaryDST In dstItem.Value
-                                Dim ItemListing As String() = dstItem.Value.GetValues(secondaryDST)
-                                For Each dstValue In ItemListing
-                                    ' Add appends rather than replaces, so a name seen more than
-                                    ' once ends up holding several values.
-                                    tempStoreDst.Add(secondaryDST, dstValue)
-                                Next
+                        'this is tricky. For the destination dictionary, we copy the same section of the destination file, comments included
+                        For Each secondaryDST In dstSection
+                            Dim ItemListing As String() = dstSection.GetValues(secondaryDST)
+                            For Each dstValue In ItemListing
+                                ' Add appends rather than replaces, so a name seen more than
+                                ' once ends up holding several values.
+                                tempStoreDst.Add(secondaryDST, dstValue)
                             Next
                         Next
 
@@ -84,6 +86,11 @@ Module settings
                         ' after a failure.
                         Return Nothing
                     End Try
+                Next
+
+                'sections that only the destination file has are kept as they are
+                For Each dstItem In dstDict
+                    If Not srcDict.ContainsKey(dstItem.Key) Then RevisedDest.Add(dstItem.Key, dstItem.Value)
                 Next
 
                 'Finally, write both new INI files!
@@ -146,8 +153,9 @@ Module settings
                 tempDict.Add(tempSection, loadDict)
             End Using
         Catch ex As Exception
-            ' The read still returns whatever sections it finished before the error.
+            ' A read that fails part way returns Nothing, so no caller takes part of a file for all of it.
             CATLog("Error reading INI File: " & Filename, True)
+            Return Nothing
         End Try
         Return tempDict
 
@@ -160,9 +168,9 @@ Module settings
             For Each Item In tempDict
                 sw.WriteLine(vbNewLine & Item.Key)
                 For Each secondaryDST In Item.Value
-                    ' The indexer joins all values with commas. Only the first value's leading "#"
-                    ' decides whether just the name is written.
-                    If Item.Value(secondaryDST).StartsWith("#") Then
+                    ' A comment line ("#" or ";") is stored with itself as its value, so just the line
+                    ' is written. Any other name is written with each of its values.
+                    If (secondaryDST.StartsWith("#") Or secondaryDST.StartsWith(";")) And Item.Value.GetValues(secondaryDST)(0) = secondaryDST Then
                         sw.WriteLine(String.Format("{0}", secondaryDST))
                     Else
                         Dim ItemListing As String() = Item.Value.GetValues(secondaryDST)

@@ -129,19 +129,40 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub IniFilesKeepCommentsSplitAtTheFirstEqualsAndAreNotMergedWithoutTheSection()
+    Public Sub ASettingsFileThatCantBeReadWholeIsNeitherMergedNorSaved()
+        Dim serverSettings = Path.Combine(ConfigFolder, "ServerSettings.ini")
+        File.AppendAllLines(serverSettings, {"[Extra]", "A line without an equals sign", "Kept=1"})
+        Dim before = File.ReadAllText(serverSettings)
+        Dim captions As New List(Of String)
+        Dim form = OpenSettings(captions)
+        Answering(Sub(f)
+                  End Sub, Sub() form.tsbSaveSettings.PerformClick(), captions)
+        form.Close()
+
+        Assert.Empty(captions)
+        Assert.Equal(before, File.ReadAllText(serverSettings))
+    End Sub
+
+    <Fact>
+    Public Sub IniFilesKeepCommentsAndValuesAndMergeOnlyNewDefaultsIntoTheirOwnSections()
         Dim iniFile = Path.Combine(Install, "rules.ini")
-        File.WriteAllLines(iniFile, {"[Section]", "# a comment", "Key=b=c"})
+        Dim lines = {"", "[Section]", "# a comment", "; another", "Key=b=c", "Color=#FF0000", "Empty=", "", "[Second]", "Other=2"}
+        File.WriteAllLines(iniFile, lines)
         Dim ini = settings.ReadINI(iniFile)
         Assert.Equal("b=c", ini("[Section]")("Key"))
         Assert.Equal("# a comment", ini("[Section]")("# a comment"))
         settings.WriteINI(iniFile, ini)
-        Assert.Equal({"", "[Section]", "# a comment", "Key=b=c"}, File.ReadAllLines(iniFile))
+        Assert.Equal(lines, File.ReadAllLines(iniFile))
 
         Dim defaults = Path.Combine(Install, "defaults.ini")
-        File.WriteAllLines(defaults, {"[Other]", "Extra=1"})
+        File.WriteAllLines(defaults, {"[Section]", "; defaults", "Empty=5", "New=1", "[Added]", "Extra=1"})
         settings.MergeINIFiles(defaults, iniFile)
-        Assert.Equal({"[Other]", "Extra=1"}, File.ReadAllLines(defaults))
-        Assert.Equal({"", "[Section]", "# a comment", "Key=b=c"}, File.ReadAllLines(iniFile))
+        Assert.Equal({"", "[Section]", "; defaults", "#Empty=5", "#New=1", "", "[Added]", "#Extra=1"}, File.ReadAllLines(defaults))
+        Assert.Equal({"", "[Section]", "New=1", "# a comment", "; another", "Key=b=c", "Color=#FF0000", "Empty=", "", "[Added]", "Extra=1", "", "[Second]", "Other=2"}, File.ReadAllLines(iniFile))
+
+        File.AppendAllLines(defaults, {"A line without an equals sign"})
+        Dim merged = {File.ReadAllText(defaults), File.ReadAllText(iniFile)}
+        settings.MergeINIFiles(defaults, iniFile)
+        Assert.Equal(merged, {File.ReadAllText(defaults), File.ReadAllText(iniFile)})
     End Sub
 End Class
