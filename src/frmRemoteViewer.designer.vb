@@ -99,7 +99,7 @@ Partial Class frmRemoteViewer
         '
         'nudPlayerListRefreshInterval
         '
-        Me.nudPlayerListRefreshInterval.Increment = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.nudPlayerListRefreshInterval.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nudPlayerListRefreshInterval.Location = New System.Drawing.Point(248, 54)
         Me.nudPlayerListRefreshInterval.Maximum = New Decimal(New Integer() {1440, 0, 0, 0})
         Me.nudPlayerListRefreshInterval.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
