@@ -34,7 +34,7 @@ Module settings
 
                 For Each Pair In srcDict
                     Try
-                        'both of these should exist, according to a parallel logic statement in ReadINI... but..
+                        'the source section always exists here; the destination one may not, see dstSection below
                         Dim tempStoreSrc As New Collections.Specialized.NameValueCollection
                         Dim tempStoreDst As New Collections.Specialized.NameValueCollection
                         'a section missing from the destination file counts as an empty one, so all its defaults are added
