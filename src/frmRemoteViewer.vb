@@ -35,9 +35,9 @@ Public Class frmRemoteViewer
             Exit Sub
         End If
         Dim timestring As String
-        For Each players1 As QueryMaster.GameServer.PlayerInfo In players
-            timestring = players1.Time.Hours & ":" & players1.Time.Minutes & ":" & players1.Time.Seconds
-            dgPlayerList.Rows.Add(players1.Name, players1.Score, timestring)
+        For Each player As QueryMaster.GameServer.PlayerInfo In players
+            timestring = player.Time.Hours & ":" & player.Time.Minutes & ":" & player.Time.Seconds
+            dgPlayerList.Rows.Add(player.Name, player.Score, timestring)
         Next
         players = Nothing
     End Sub
@@ -45,9 +45,9 @@ Public Class frmRemoteViewer
     Private Sub PlayerCountDisplay()
         ' On failure the error is logged and the label keeps its last count.
         Try
-            Dim server = QM.GetServerInfo
-            lblPlayerCount.Text = server.Players & "/" & server.MaxPlayers
-            server = Nothing
+            Dim info = QM.GetServerInfo
+            lblPlayerCount.Text = info.Players & "/" & info.MaxPlayers
+            info = Nothing
         Catch ex As Exception
             CATLog("Error getting player counts", True)
         End Try

@@ -167,15 +167,15 @@ Module settings
         Using sw As New IO.StreamWriter(Filename)
             For Each Item In tempDict
                 sw.WriteLine(vbNewLine & Item.Key)
-                For Each secondaryDST In Item.Value
+                For Each name In Item.Value
                     ' A comment line ("#" or ";") is stored with itself as its value, so just the line
                     ' is written. Any other name is written with each of its values.
-                    If (secondaryDST.StartsWith("#") Or secondaryDST.StartsWith(";")) And Item.Value.GetValues(secondaryDST)(0) = secondaryDST Then
-                        sw.WriteLine(String.Format("{0}", secondaryDST))
+                    If (name.StartsWith("#") Or name.StartsWith(";")) And Item.Value.GetValues(name)(0) = name Then
+                        sw.WriteLine(String.Format("{0}", name))
                     Else
-                        Dim ItemListing As String() = Item.Value.GetValues(secondaryDST)
-                        For Each doublets In ItemListing
-                            sw.WriteLine(String.Format("{0}={1}", secondaryDST, doublets))
+                        Dim ItemListing As String() = Item.Value.GetValues(name)
+                        For Each value In ItemListing
+                            sw.WriteLine(String.Format("{0}={1}", name, value))
                         Next
                     End If
                 Next
