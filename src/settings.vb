@@ -171,7 +171,7 @@ Module settings
                     ' A comment line ("#" or ";") is stored with itself as its value, so just the line
                     ' is written. Any other name is written with each of its values.
                     If (name.StartsWith("#") Or name.StartsWith(";")) And Item.Value.GetValues(name)(0) = name Then
-                        sw.WriteLine(String.Format("{0}", name))
+                        sw.WriteLine(name)
                     Else
                         Dim ItemListing As String() = Item.Value.GetValues(name)
                         For Each value In ItemListing
