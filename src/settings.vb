@@ -109,7 +109,6 @@ Module settings
         Dim tempDict As New Dictionary(Of String, Collections.Specialized.NameValueCollection)(StringComparer.OrdinalIgnoreCase)
 
         Dim currentRead As String
-        Dim curCollection As New List(Of String)
         Dim tempSection As String = ""
 
         Try
